@@ -220,7 +220,7 @@ Public Class Form1
         stringResult = stringResult & "Manifold dia (mm)" & vbTab & txtMD.Text & vbCr
         stringResult = stringResult & "Orifice dia (mm)" & vbTab & txtOD.Text & vbCr
         stringResult = stringResult & "Number of orifices" & vbTab & txtNO.Text & vbCr
-        stringResult = stringResult & "Orifice spacing (mm)" & vbTab & txtOS.Text & vbCr
+        stringResult = stringResult & "Orifice spacing (m)" & vbTab & txtOS.Text & vbCr
         stringResult = stringResult & "Pipe roughness(mm)" & vbTab & txtRO.Text & vbCr
         stringResult = stringResult & "Design flow (m^3/h)" & vbTab & txtQ.Text & vbCr & vbCr
         stringResult = stringResult & "RESULTS" & vbCr

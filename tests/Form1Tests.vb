@@ -53,6 +53,7 @@ Public Class Form1Tests
         Dim report As String = Clipboard.GetText()
         Assert.StartsWith(" DIVIDING FLOW MANIFOLD DESIGN" & vbCr, report)
         Assert.Contains("Manifold dia (mm)" & vbTab & "100" & vbCr, report)
+        Assert.Contains("Orifice spacing (m)" & vbTab & "1" & vbCr, report)
         Assert.Contains("Design flow (m^3/h)" & vbTab & "10" & vbCr, report)
         Assert.Contains("Orifice discharge ratio*" & vbTab & "1.003" & vbCr, report)
         Assert.Contains("Manifold head loss (m)" & vbTab & "1.476" & vbCr, report)
