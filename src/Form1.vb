@@ -17,7 +17,7 @@ Public Class Form1
     Dim KVISC, G, FACTOR, OA, MA As Double
     Dim COUNT, I, J As Integer
     ''' <summary>
-    ''' Indices 1 to NO are used, so an NO above 100 runs past these arrays.
+    ''' Indices 1 to NO are used; btnCALC_Click enlarges these arrays for an NO above 100.
     ''' </summary>
     Dim QO(100) As Double
     Dim SUMQ As Double
@@ -36,6 +36,7 @@ Public Class Form1
         MD = (Val(txtMD.Text)) / 1000
         OD = (Val(txtOD.Text)) / 1000
         NO = (Val(txtNO.Text))
+        If NO > 100 Then ReDim QO(NO), OV(NO)
         ' Spacing is used as entered, multiplying the friction slope SF.
         OS = (Val(txtOS.Text))
         RO = (Val(txtRO.Text)) / 1000
@@ -70,9 +71,9 @@ Public Class Form1
             D = MD
             Call FrictF()
             SF = (F * MV ^ 2) / (2 * G * MD)
-            DELH = DELH - OS * SF
+            DELH = DELH + OS * SF
             SUMQ = QO(1)
-            ' Walks from orifice 1 toward the supply end, taking one spacing of friction loss off
+            ' Walks from orifice 1 toward the supply end, adding one spacing of friction loss to
             ' the available head at each orifice.
             For J = 2 To NO
 2:              '   LABEL
@@ -91,7 +92,7 @@ Public Class Form1
                 D = MD
                 Call FrictF()
                 SF = (F * MV ^ 2) / (2 * G * MD)
-                DELH = DELH - OS * SF
+                DELH = DELH + OS * SF
                 SUMQ = SUMQ + QO(J)
             Next J
             ' After the first pass this scales the first orifice flow so that the orifice flows

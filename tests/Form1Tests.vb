@@ -40,8 +40,14 @@ Public Class Form1Tests
     Public Sub CalculateCombining()
         Dim frm As Form1 = Shown("100", "10", "10", "1", "0.1", "10", True)
         Click(frm, "btnCALC")
-        CheckResults(frm, "1.001", "1.768", "0.354")
+        CheckResults(frm, "0.999", "1.778", "0.354")
         Assert.Equal(" COMBINING FLOW MANIFOLD", frm.Controls("lblTYPE").Text)
+        frm.Close()
+        ' The head across the orifices rises toward the supply end, so it stays positive, and CD
+        ' goes above its 0.6 floor.
+        frm = Shown("25", "5", "20", "0.5", "0.1", "1", True)
+        Click(frm, "btnCALC")
+        CheckResults(frm, "0.524", "0.114", "0.570")
         frm.Close()
     End Sub
 
@@ -86,17 +92,12 @@ Public Class Form1Tests
         Dim frm As Form1 = Shown("100", "10", "10", "1", "0.1", "10", True)
         Click(frm, "btnCALC")
         Click(frm, "btnCALC")
-        CheckResults(frm, "1.001", "1.768", "0.354")
+        CheckResults(frm, "0.999", "1.778", "0.354")
         frm.Close()
         ' Laminar branch of the friction factor.
         frm = Shown("100", "10", "10", "1", "0.1", "0.5", False)
         Click(frm, "btnCALC")
         CheckResults(frm, "1.001", "0.004", "0.018")
-        frm.Close()
-        ' Combining discharge coefficient above its 0.6 floor.
-        frm = Shown("50", "8", "20", "0.5", "0.05", "5", True)
-        Click(frm, "btnCALC")
-        CheckResults(frm, "0.916", "0.191", "0.707")
         frm.Close()
     End Sub
 End Class
