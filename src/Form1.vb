@@ -4,7 +4,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub TextBox3_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtNO.TextChanged
+    Private Sub txtNO_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtNO.TextChanged
 
     End Sub
 
