@@ -51,7 +51,7 @@ Public Class Form1
         '
         '   COMBINING FLOW DESIGN ROUTINE
         '
-        If rdbCOMB.Checked = "true" Then
+        If rdbCOMB.Checked Then
             lblTYPE.Text = " COMBINING FLOW MANIFOLD"
             COUNT = 1
             '
@@ -106,7 +106,7 @@ Public Class Form1
         '
         '   DIVIDING FLOW DESIGN ROUTINE
         '
-        If rdbDIV.Checked = "true" Then
+        If rdbDIV.Checked Then
             lblTYPE.Text = " DIVIDING FLOW MANIFOLD"
             COUNT = 1
 3:          'LABEL
